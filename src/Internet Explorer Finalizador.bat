@@ -1,0 +1,2 @@
+@echo off
+taskkill /F /IM iexplore.exe
