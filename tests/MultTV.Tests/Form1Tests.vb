@@ -65,15 +65,21 @@ Public Class Form1Tests
             (Main.Adultos18ToolStripMenuItem, GetType(Mult_TV.Form12), "Adultos + 18"),
             (Main.GuiaDeCanaisToolStripMenuItem1, GetType(Mult_TV.Form13), "Guia de Canais")}
         For Each open In opens
+            Shows(open.Window).ForEach(Sub(window) window.Close())
             open.Item.PerformClick()
             open.Item.PerformClick()
-            Dim shown = Application.OpenForms.Cast(Of Form)().Where(Function(window) window.GetType() Is open.Window AndAlso window.Visible).ToList()
-            Assert.Single(shown)
-            Assert.Equal(open.Title, shown(0).Text)
+            Assert.Equal(open.Title, Assert.Single(Shows(open.Window)).Text)
         Next
+        Main.Button5.PerformClick()
+        Main.ReportarCanalOFFToolStripMenuItem.PerformClick()
+        Assert.Single(Shows(GetType(Mult_TV.Form9)))
         Assert.Equal("Mult-TV - O melhor da TV para Você ! " & vbCrLf & "Versão 3.4", Forms.Form6.Label1.Text)
         Assert.Contains("500 kps", Forms.Form7.Label1.Text)
     End Sub
+
+    Private Shared Function Shows(window As Type) As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(open) open.GetType() Is window AndAlso open.Visible).ToList()
+    End Function
 
     <Fact>
     Public Sub MessagesShowTheirText()
