@@ -73,8 +73,8 @@ Public Class Form1Tests
         Main.Button5.PerformClick()
         Main.ReportarCanalOFFToolStripMenuItem.PerformClick()
         Assert.Single(Shows(GetType(Mult_TV.Form9)))
-        Assert.Equal("Mult-TV - O melhor da TV para Você ! " & vbCrLf & "Versão 3.4", Forms.Form6.Label1.Text)
-        Assert.Contains("500 kps", Forms.Form7.Label1.Text)
+        Assert.Equal(Main.Text & vbCrLf & Main.LinkLabel4.Text, Forms.Form6.Label1.Text)
+        Assert.Equal("Internet Explorer 8" & vbCrLf & "Adobe Flash Player instalado no Internet Explorer" & vbCrLf & "Coneção de no minimo de 500 kps", Forms.Form7.Label1.Text)
     End Sub
 
     Private Shared Function Shows(window As Type) As List(Of Form)
