@@ -193,6 +193,7 @@ Public Class Form1
     Private Sub MiniPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiniPlayerToolStripMenuItem.Click
         ' Switching to the start page unloads whatever channel was playing. Button2 and "Parar a
         ' Transmição" use the same URL to stop playback, so change all of them together.
+        Web.ScrollBarsEnabled = True
         Web.Navigate("http://tvhost.example/inicio3.4.htm")
         ' Hide keeps the form and its browsers alive. Without the Navigate above, the current
         ' stream would keep playing in the hidden window while Form3 is open.
@@ -202,6 +203,7 @@ Public Class Form1
     End Sub
 
     Private Sub PararATransmiçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PararATransmiçãoToolStripMenuItem.Click
+        Web.ScrollBarsEnabled = True
         Web.Navigate("http://tvhost.example/inicio3.4.htm")
 
     End Sub
@@ -212,6 +214,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Web.ScrollBarsEnabled = True
         Web.Navigate("http://tvhost.example/inicio3.4.htm")
 
 
@@ -302,9 +305,8 @@ Public Class Form1
     End Sub
 
     Private Sub FinalizadorIEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinalizadorIEToolStripMenuItem.Click
-        ' A relative path is resolved against the current working directory, not the program
-        ' folder. If the batch file is missing there, Shell throws FileNotFoundException.
-        Shell("Internet Explorer Finalizador.bat", AppWinStyle.MinimizedFocus)
+        ' The batch file is taken from the program folder, whatever the working folder is.
+        Shell("""" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Internet Explorer Finalizador.bat") & """", AppWinStyle.MinimizedFocus)
 
     End Sub
 
@@ -340,6 +342,7 @@ Public Class Form1
         GroupBox1.Visible = False
         Web2.Visible = False
         LinkLabel4.Visible = False
+        Button7.Visible = False
 
     End Sub
 
@@ -351,6 +354,7 @@ Public Class Form1
         Web2.Visible = True
         LinkLabel4.Visible = True
         GroupBox1.Visible = True
+        Button7.Visible = True
 
     End Sub
 
@@ -398,8 +402,7 @@ Public Class Form1
     End Sub
 
     Private Sub YoutubeOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YoutubeOToolStripMenuItem.Click
-        ' The setting stays on the control, and no shown code turns it back on. Every page loaded
-        ' afterwards also has no scroll bars.
+        ' The setting stays on the control until another page of Web turns the scroll bars back on.
         Web.ScrollBarsEnabled = False
         ' This channel page comes from a different host than the other channel pages.
         Web.Navigate("http://tvmirror.example/Canais/youtube.htm")
@@ -430,6 +433,7 @@ Public Class Form1
         ' MsgBox is modal, so the extras page only starts loading after the user closes the
         ' warning.
         MsgBox("Deixe só o Mult-TV aberto para assistir este conteudo sem Travar.")
+        Web.ScrollBarsEnabled = True
         Web.Navigate("http://tvhost.example/extras3.htm")
     End Sub
 
@@ -487,6 +491,7 @@ Public Class Form1
 
     Private Sub RádioToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RádioToolStripMenuItem.Click
         ' The radio page replaces the current channel in Web, which stops whatever was playing.
+        Web.ScrollBarsEnabled = True
         Web.Navigate("http://tvhost.example/radio.htm")
 
     End Sub

@@ -40,7 +40,7 @@ Public Class Form3
 
     Private Sub InicioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InicioToolStripMenuItem.Click
         'inicio
-        Web.Navigate("")
+        Web.Navigate("http://channels.example/inicio3.4.htm")
 
     End Sub
     Private Sub AtualizarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtualizarToolStripMenuItem.Click

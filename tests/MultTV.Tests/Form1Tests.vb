@@ -18,7 +18,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub OcultarTudoHidesThePartsAndAtivarTudoOrExtrasBringThemBack()
-        Dim parts As Control() = {Main.Web, Main.Web2, Main.Label1, Main.LinkLabel4, Main.Button5, Main.Button6, Main.GroupBox1}
+        Dim parts As Control() = {Main.Web, Main.Web2, Main.Label1, Main.LinkLabel4, Main.Button5, Main.Button6, Main.Button7, Main.GroupBox1}
         Main.OcultarTudoToolStripMenuItem.PerformClick()
         Assert.All(parts, Sub(part) Assert.False(part.Visible, part.Name))
         Assert.True(Main.MenuStrip1.Visible)
@@ -33,9 +33,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub YoutubeTurnsScrollBarsOff()
-        Main.YoutubeOToolStripMenuItem.PerformClick()
-        Assert.False(Main.Web.ScrollBarsEnabled)
+    Public Sub YoutubeTurnsScrollBarsOffAndTheOtherPagesTurnThemBackOn()
+        Dim pages As Action() = {
+            AddressOf Main.Button2.PerformClick,
+            AddressOf Main.PararATransmiçãoToolStripMenuItem.PerformClick,
+            AddressOf Main.RádioToolStripMenuItem.PerformClick,
+            Sub() Shown(AddressOf Main.CanaisExtrasToolStripMenuItem1.PerformClick),
+            Sub()
+                Main.MiniPlayerToolStripMenuItem.PerformClick()
+                Forms.Form3.Close()
+            End Sub}
+        For Each page In pages
+            Main.YoutubeOToolStripMenuItem.PerformClick()
+            Assert.False(Main.Web.ScrollBarsEnabled)
+            page()
+            Assert.True(Main.Web.ScrollBarsEnabled)
+        Next
     End Sub
 
     <Fact>
@@ -100,7 +113,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub FinalizadorIERunsItsBatchFile()
         Dim before = Environment.CurrentDirectory
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Environment.CurrentDirectory = Path.GetTempPath()
         Try
             Assert.Null(Record.Exception(AddressOf Main.FinalizadorIEToolStripMenuItem.PerformClick))
         Finally
