@@ -44,8 +44,8 @@ Partial Class Form1
         Me.GuiaDeCanaisToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator()
         Me.GuiaDeCanaisToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FunçõesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.JanelaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FixarTelaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DexfixarTelaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesfixarTelaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GravarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GravarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -245,24 +245,24 @@ Partial Class Form1
         'FunçõesToolStripMenuItem
         '
         Me.FunçõesToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.FunçõesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FixarTelaToolStripMenuItem, Me.GravarToolStripMenuItem, Me.TestarVelocidadeToolStripMenuItem, Me.PararATransmiçãoToolStripMenuItem, Me.MiniPlayerToolStripMenuItem, Me.ToolStripMenuItem2, Me.VerificarAtualizaçõesToolStripMenuItem, Me.FinalizadorIEToolStripMenuItem, Me.OqueÉOFinalizadorIEToolStripMenuItem, Me.ToolStripMenuItem5, Me.OcultarTudoToolStripMenuItem, Me.AtivarTudoToolStripMenuItem})
+        Me.FunçõesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.JanelaToolStripMenuItem, Me.GravarToolStripMenuItem, Me.TestarVelocidadeToolStripMenuItem, Me.PararATransmiçãoToolStripMenuItem, Me.MiniPlayerToolStripMenuItem, Me.ToolStripMenuItem2, Me.VerificarAtualizaçõesToolStripMenuItem, Me.FinalizadorIEToolStripMenuItem, Me.OqueÉOFinalizadorIEToolStripMenuItem, Me.ToolStripMenuItem5, Me.OcultarTudoToolStripMenuItem, Me.AtivarTudoToolStripMenuItem})
         Me.FunçõesToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.FunçõesToolStripMenuItem.Name = "FunçõesToolStripMenuItem"
         Me.FunçõesToolStripMenuItem.Size = New System.Drawing.Size(63, 20)
         Me.FunçõesToolStripMenuItem.Text = "Funções"
         '
+        'JanelaToolStripMenuItem
+        '
+        Me.JanelaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FixarTelaToolStripMenuItem, Me.DesfixarTelaToolStripMenuItem})
+        Me.JanelaToolStripMenuItem.Name = "JanelaToolStripMenuItem"
+        Me.JanelaToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
+        Me.JanelaToolStripMenuItem.Text = "Janela"
+        '
         'FixarTelaToolStripMenuItem
         '
-        Me.FixarTelaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DexfixarTelaToolStripMenuItem, Me.DesfixarTelaToolStripMenuItem})
         Me.FixarTelaToolStripMenuItem.Name = "FixarTelaToolStripMenuItem"
-        Me.FixarTelaToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
-        Me.FixarTelaToolStripMenuItem.Text = "Janela"
-        '
-        'DexfixarTelaToolStripMenuItem
-        '
-        Me.DexfixarTelaToolStripMenuItem.Name = "DexfixarTelaToolStripMenuItem"
-        Me.DexfixarTelaToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
-        Me.DexfixarTelaToolStripMenuItem.Text = "Fixar Tela "
+        Me.FixarTelaToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
+        Me.FixarTelaToolStripMenuItem.Text = "Fixar Tela "
         '
         'DesfixarTelaToolStripMenuItem
         '
@@ -558,8 +558,8 @@ Partial Class Form1
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents ParceirosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JanelaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FixarTelaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DexfixarTelaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesfixarTelaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GravarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestarVelocidadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

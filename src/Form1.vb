@@ -120,15 +120,12 @@ Public Class Form1
     ''' This is the "Janela" parent menu, so a click on it only opens the submenu. Pinning and
     ''' unpinning are handled by its two children.
     ''' </summary>
-    Private Sub FixarTelaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixarTelaToolStripMenuItem.Click
+    Private Sub JanelaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JanelaToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub DexfixarTelaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DexfixarTelaToolStripMenuItem.Click
+    Private Sub FixarTelaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FixarTelaToolStripMenuItem.Click
 
-        ' The designer labels this item "Fixar Tela", so this handler is the one that pins the
-        ' window. DesfixarTela is the one that unpins it. Match handlers to the designer Text, not
-        ' to the member names.
         Me.TopMost = True
 
     End Sub

@@ -10,7 +10,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub JanelaPinsThenUnpinsTheWindow()
-        Main.DexfixarTelaToolStripMenuItem.PerformClick()
+        Main.FixarTelaToolStripMenuItem.PerformClick()
         Assert.True(Main.TopMost)
         Main.DesfixarTelaToolStripMenuItem.PerformClick()
         Assert.False(Main.TopMost)
