@@ -60,13 +60,13 @@ Partial Class Form1
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator()
         Me.OcultarTudoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AtivarTudoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SobreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MaisToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LinksDoMultTVToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TwitterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacebookToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SiteOficialToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.SairToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AjudaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OQueÉOMultTVToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CriadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.XatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -156,7 +156,7 @@ Partial Class Form1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.Black
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CategoriasDosCanaisToolStripMenuItem, Me.FunçõesToolStripMenuItem, Me.SobreToolStripMenuItem, Me.XatToolStripMenuItem, Me.RequesitosToolStripMenuItem, Me.ParceirosToolStripMenuItem, Me.CanaisNãoAbremToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CategoriasDosCanaisToolStripMenuItem, Me.FunçõesToolStripMenuItem, Me.MaisToolStripMenuItem, Me.XatToolStripMenuItem, Me.RequesitosToolStripMenuItem, Me.ParceirosToolStripMenuItem, Me.CanaisNãoAbremToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 470)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(540, 24)
@@ -347,13 +347,13 @@ Partial Class Form1
         Me.AtivarTudoToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
         Me.AtivarTudoToolStripMenuItem.Text = "Ativar Tudo !"
         '
-        'SobreToolStripMenuItem
+        'MaisToolStripMenuItem
         '
-        Me.SobreToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LinksDoMultTVToolStripMenuItem, Me.ToolStripMenuItem3, Me.SairToolStripMenuItem, Me.OQueÉOMultTVToolStripMenuItem, Me.CriadToolStripMenuItem})
-        Me.SobreToolStripMenuItem.ForeColor = System.Drawing.Color.White
-        Me.SobreToolStripMenuItem.Name = "SobreToolStripMenuItem"
-        Me.SobreToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.SobreToolStripMenuItem.Text = "Mais"
+        Me.MaisToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LinksDoMultTVToolStripMenuItem, Me.ToolStripMenuItem3, Me.AjudaToolStripMenuItem, Me.OQueÉOMultTVToolStripMenuItem, Me.CriadToolStripMenuItem})
+        Me.MaisToolStripMenuItem.ForeColor = System.Drawing.Color.White
+        Me.MaisToolStripMenuItem.Name = "MaisToolStripMenuItem"
+        Me.MaisToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.MaisToolStripMenuItem.Text = "Mais"
         '
         'LinksDoMultTVToolStripMenuItem
         '
@@ -385,11 +385,11 @@ Partial Class Form1
         Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(165, 6)
         '
-        'SairToolStripMenuItem
+        'AjudaToolStripMenuItem
         '
-        Me.SairToolStripMenuItem.Name = "SairToolStripMenuItem"
-        Me.SairToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
-        Me.SairToolStripMenuItem.Text = "Ajuda"
+        Me.AjudaToolStripMenuItem.Name = "AjudaToolStripMenuItem"
+        Me.AjudaToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
+        Me.AjudaToolStripMenuItem.Text = "Ajuda"
         '
         'OQueÉOMultTVToolStripMenuItem
         '
@@ -549,7 +549,7 @@ Partial Class Form1
     Friend WithEvents CategoriasDosCanaisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CanaisExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FunçõesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SobreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RequesitosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -565,7 +565,7 @@ Partial Class Form1
     Friend WithEvents TestarVelocidadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjudaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GuiaDeCanaisToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents GuiaDeCanaisToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PararATransmiçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

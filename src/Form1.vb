@@ -151,7 +151,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub SairToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SairToolStripMenuItem.Click
+    Private Sub AjudaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AjudaToolStripMenuItem.Click
         Form5.Show()
 
     End Sub
@@ -164,7 +164,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub SobreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SobreToolStripMenuItem.Click
+    Private Sub MaisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaisToolStripMenuItem.Click
 
     End Sub
 

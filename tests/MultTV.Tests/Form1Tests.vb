@@ -67,7 +67,7 @@ Public Class Form1Tests
         Assert.Equal("Avisos", Forms.Form8.Text)
         Dim opens As (Item As Object, Window As Type, Title As String)() = {
             (Main.ParceirosToolStripMenuItem, GetType(Mult_TV.Form4), "Parceiros do Mult-TV"),
-            (Main.SairToolStripMenuItem, GetType(Mult_TV.Form5), "Central de Ajuda"),
+            (Main.AjudaToolStripMenuItem, GetType(Mult_TV.Form5), "Central de Ajuda"),
             (Main.OQueÉOMultTVToolStripMenuItem, GetType(Mult_TV.Form6), "Sobre"),
             (Main.RequesitosToolStripMenuItem, GetType(Mult_TV.Form7), "Requesitos"),
             (Main.Button5, GetType(Mult_TV.Form9), "Chat"),
