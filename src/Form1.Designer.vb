@@ -49,7 +49,7 @@ Partial Class Form1
         Me.DesfixarTelaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GravarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GravarToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TutorialDeComoGravarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BaixarOATubeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TestarVelocidadeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PararATransmiçãoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MiniPlayerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -272,7 +272,7 @@ Partial Class Form1
         '
         'GravarToolStripMenuItem
         '
-        Me.GravarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GravarToolStripMenuItem1, Me.TutorialDeComoGravarToolStripMenuItem})
+        Me.GravarToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GravarToolStripMenuItem1, Me.BaixarOATubeToolStripMenuItem})
         Me.GravarToolStripMenuItem.Name = "GravarToolStripMenuItem"
         Me.GravarToolStripMenuItem.Size = New System.Drawing.Size(194, 22)
         Me.GravarToolStripMenuItem.Text = "Gravar "
@@ -283,11 +283,11 @@ Partial Class Form1
         Me.GravarToolStripMenuItem1.Size = New System.Drawing.Size(151, 22)
         Me.GravarToolStripMenuItem1.Text = "Como Gravar"
         '
-        'TutorialDeComoGravarToolStripMenuItem
+        'BaixarOATubeToolStripMenuItem
         '
-        Me.TutorialDeComoGravarToolStripMenuItem.Name = "TutorialDeComoGravarToolStripMenuItem"
-        Me.TutorialDeComoGravarToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
-        Me.TutorialDeComoGravarToolStripMenuItem.Text = "Baixar o aTube"
+        Me.BaixarOATubeToolStripMenuItem.Name = "BaixarOATubeToolStripMenuItem"
+        Me.BaixarOATubeToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
+        Me.BaixarOATubeToolStripMenuItem.Text = "Baixar o aTube"
         '
         'TestarVelocidadeToolStripMenuItem
         '
@@ -570,7 +570,7 @@ Partial Class Form1
     Friend WithEvents GuiaDeCanaisToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PararATransmiçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GravarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TutorialDeComoGravarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BaixarOATubeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MiniPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OQueÉOMultTVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button5 As System.Windows.Forms.Button

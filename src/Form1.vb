@@ -180,7 +180,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TutorialDeComoGravarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TutorialDeComoGravarToolStripMenuItem.Click
+    Private Sub BaixarOATubeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BaixarOATubeToolStripMenuItem.Click
         ' This opens the page in the default browser, not inside Web.
         System.Diagnostics.Process.Start("http://www.baixaki.com.br/download/atube-catcher.htm")
 
