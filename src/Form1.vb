@@ -289,8 +289,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ' VB is not case sensitive, so "show" calls Form.Show.
-        Form11.show()
+        Form11.Show()
 
     End Sub
 
